@@ -1,0 +1,180 @@
+Partial Public Class App1
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' If GetObject fails, objWMIService stays Nothing and no restore point is attempted. The only
+    ''' feedback is then the Processing balloon.
+    ''' </summary>
+    Private Sub CreateSystemRestorePoint()
+        On Error Resume Next
+        Dim objWMIService As Object = GetObject("winmgmts:\\.\root\default:Systemrestore")
+        NotifyIcon1.ShowBalloonTip(5000, "Processing...", "We are just processing your request to create a system restore point.", ToolTipIcon.Info)
+        If Not objWMIService Is Nothing Then
+            ' The two numbers are passed as the restore point type and event type, in that order.
+            ' A return of 0 is taken as success.
+            Dim objItem = objWMIService.CreateRestorePoint("UWT Restore Point", 0, 100)
+            If objItem = 0 Then
+                NotifyIcon1.ShowBalloonTip(6000, "Finished!", "Successfully created a restore point!", ToolTipIcon.Info)
+            Else
+                MsgBox("Failed!", MsgBoxStyle.Critical)
+            End If
+        End If
+    End Sub
+
+    Private Sub clearrecentlistitems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearrecentlistitems.Click
+        ' The False argument makes a missing Usage key a no-op rather than an error.
+        My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", True).DeleteSubKeyTree("Usage", False)
+        NotifyIcon1.ShowBalloonTip(6000, "Finished...", "You may need to end PC Settings task from Task Manager to see changes!", ToolTipIcon.Info)
+    End Sub
+
+    Private Sub sideabout_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sideabout.LinkClicked
+        Button5.Visible = False
+        Button4.Visible = False
+        Button3.Visible = False
+        Button1.Visible = False
+        ' All side links take sidesysinfo's family and size, and only sideabout becomes bold.
+        sidesysinfo.Font = New Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sidecustomiza.Font = New Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideuser.Font = New Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideperformance.Font = New Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sidesecurity.Font = New Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideadditional.Font = New Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideie.Font = New Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideabout.Font = New Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Bold)
+        ' Every page is removed, About included, so the Add below leaves About as the only page
+        ' whichever page was shown before. Removing a page that is not present does nothing.
+        TabControl1.TabPages.Remove(SysInfo)
+        TabControl1.TabPages.Remove(Logon)
+        TabControl1.TabPages.Remove(taskbar1)
+        TabControl1.TabPages.Remove(Security)
+        TabControl1.TabPages.Remove(Performance)
+        TabControl1.TabPages.Remove(WindowsExplorer)
+        TabControl1.TabPages.Remove(AdditionalTweaks)
+        TabControl1.TabPages.Remove(Windows8)
+        TabControl1.TabPages.Remove(About)
+        TabControl1.TabPages.Remove(additionmetro)
+        TabControl1.TabPages.Remove(ie)
+        TabControl1.TabPages.Add(About)
+    End Sub
+
+    Private Sub LinkLabel1_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        System.Diagnostics.Process.Start("http://www.tweaks.example/")
+    End Sub
+
+    Private Sub Label21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label21.Click
+        System.Diagnostics.Process.Start("http://www.tweaks.example/")
+    End Sub
+
+    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
+        System.Diagnostics.Process.Start("http://www.tweaks.example/")
+    End Sub
+
+    Private Sub LinkLabel2_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+        System.Diagnostics.Process.Start("http://www.devsite.example/")
+    End Sub
+
+    ''' <summary>
+    ''' The tick repeats until the balloon is actually shown. BalloonTipShown then stops the timer,
+    ''' so one start of Timer1 gives one balloon.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        NotifyIcon1.Visible = True
+        NotifyIcon1.ShowBalloonTip(5000, "You're done!", "You have successfully applied the tweaks!", ToolTipIcon.Info)
+    End Sub
+
+    Private Sub NotifyIcon1_BalloonTipShown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotifyIcon1.BalloonTipShown
+        Timer1.Stop()
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        On Error Resume Next
+        ' Any failure to start the program is ignored without a message.
+        System.Diagnostics.Process.Start("C:\Windows\System32\UserAccountControlSettings.exe")
+    End Sub
+
+    Private Sub notificationsdisplay_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles notificationsdisplay.Scroll
+        ' The slider value is shown in seconds, e.g. value 5 gives "5 sec".
+        Label46.Text = notificationsdisplay.Value & " sec"
+    End Sub
+
+    Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
+        System.Diagnostics.Process.Start("http://forum.tweaks.example/freeware/35684-support-ultimate-windows-tweaker-3-0-a.html")
+    End Sub
+
+    Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
+        ' Error trapping lets the first DeleteFile run when no earlier copy exists. That removal
+        ' ensures ReadAllText sees only this download.
+        On Error Resume Next
+        If My.Computer.Network.IsAvailable Then
+            My.Computer.FileSystem.DeleteFile("C:\x2.txt")
+            NotifyIcon1.ShowBalloonTip(6000, "Downloading...", "We are downloading a small file to check for updates.", ToolTipIcon.Info)
+            My.Computer.Network.DownloadFile("http://www.tweaks.example/downloads/x1.txt", "C:\x2.txt")
+            Dim x3 As String = My.Computer.FileSystem.ReadAllText("C:\x2.txt")
+            Dim x4 As String = My.Application.Info.Version.ToString
+            If x3 = x4 Then
+                MsgBox("You're already on up-to-date version!", MsgBoxStyle.Information)
+            Else
+                If MsgBox("Ultimate Windows Tweaker " & My.Computer.FileSystem.ReadAllText("C:\x2.txt") & " is available for download!" & Environment.NewLine & Environment.NewLine & "Do you want to update?", MsgBoxStyle.Information Or MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                    System.Diagnostics.Process.Start("http://www.tweaks.example/ultimate-windows-tweaker-3-windows-8")
+                End If
+            End If
+            ' The downloaded file is removed after both reads of it.
+            My.Computer.FileSystem.DeleteFile("C:\x2.txt")
+        Else
+            MsgBox("Internet connection is unavailable!", MsgBoxStyle.Critical)
+        End If
+    End Sub
+
+    Private Sub LinkLabel5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
+        System.Diagnostics.Process.Start("http://www.tweaks.example/submit-bugs-ultimate-windows-tweaker")
+    End Sub
+
+    Private Sub LinkLabel6_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked
+        System.Diagnostics.Process.Start("http://www.tweaks.example/ultimate-windows-tweaker-3-windows-8")
+    End Sub
+
+    ''' <summary>
+    ''' The button caption is the only toggle state. It names the action the next click performs, so
+    ''' the caption and the registry value must change together.
+    ''' </summary>
+    Private Sub removeshortarrows_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles removeshortarrows.Click
+        If removeshortarrows.Text = "Restore Shortcut Arrows From Shortcut Icons" Then
+            removeshortarrows.Text = "Remove Shortcut Arrows From Shortcut Icons"
+            ' CreateSubKey opens Shell Icons or creates it. The False argument makes a missing
+            ' value 29 a no-op rather than an error.
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Explorer", True).CreateSubKey("Shell Icons").DeleteValue("29", False)
+        Else
+            removeshortarrows.Text = "Restore Shortcut Arrows From Shortcut Icons"
+            ' Writable HKLM keys need the process to run elevated.
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Explorer", True).CreateSubKey("Shell Icons").SetValue("29", "empty.ico,0", Microsoft.Win32.RegistryValueKind.String)
+        End If
+        ' Error trapping starts only here. A failed registry write still raises, but failures
+        ' ending Explorer are ignored.
+        On Error Resume Next
+        For Each P As Process In System.Diagnostics.Process.GetProcessesByName("EXPLORER")
+            P.Kill()
+            ' Each Explorer process is waited for before moving on. DoEvents keeps the form
+            ' repainting during the wait.
+            While Not P.HasExited
+                Application.DoEvents() 'Prevent Form Lock
+            End While
+        Next
+    End Sub
+
+    Private Sub recovery_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles recovery.Click
+        ' Shell does not wait, so the form stays responsive while Recovery is open.
+        Shell("control /name Microsoft.Recovery", AppWinStyle.MinimizedFocus)
+    End Sub
+
+    Private Sub sfcscan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sfcscan.Click
+        NotifyIcon1.ShowBalloonTip(15000, "Continue", "The scan has started. It will take few minutes to complete. Until then you can continue your work.", ToolTipIcon.Info)
+        ' Wait is True, so the form's thread blocks until sfc exits. That is why the balloon on
+        ' the line above has to be shown before this call.
+        Shell("sfc /scannow", AppWinStyle.NormalFocus, True)
+    End Sub
+
+    Private Sub App1_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        WEI1()
+    End Sub
+
+End Class
