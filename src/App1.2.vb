@@ -3,8 +3,6 @@ Partial Public Class App1
 
     Private WM_PAINT As Integer = &HF
 
-    Private Declare Auto Function FindWindowEx Lib "user32" (ByVal hWnd1 As Integer, ByVal hWnd2 As Integer, ByVal lpsz1 As String, ByVal lpsz2 As String) As Integer
-
     ''' <summary>
     ''' Initializers run in declaration order before New, and each lookup searches the handle found
     ''' above, so keep this order.

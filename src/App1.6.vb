@@ -21,6 +21,20 @@ Partial Public Class App1
         End If
     End Sub
 
+    ''' <summary>
+    ''' Shows the Windows Experience Index base score in wei. If GetObject fails, the label keeps
+    ''' "Not Available".
+    ''' </summary>
+    Private Sub WEI1()
+        On Error Resume Next
+        Dim objWMIService As Object = GetObject("winmgmts:\\.\root\cimv2")
+        If Not objWMIService Is Nothing Then
+            For Each objItem In objWMIService.ExecQuery("Select * From Win32_WinSAT")
+                wei.Text = objItem.WinSPRLevel
+            Next
+        End If
+    End Sub
+
     Private Sub clearrecentlistitems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearrecentlistitems.Click
         ' The False argument makes a missing Usage key a no-op rather than an error.
         My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", True).DeleteSubKeyTree("Usage", False)

@@ -1,3 +1,4 @@
+Imports System.Runtime.InteropServices
 <Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class App1
     Inherits System.Windows.Forms.Form
@@ -77,7 +78,7 @@ Partial Public Class App1
     ''' are Integer here while SendMessage takes an IntPtr, so a handle from this call must be
     ''' converted with New IntPtr before it is passed to SendMessage.
     ''' </summary>
-    Private Declare Auto Function FindWindowEx Lib "user32" Alias "FindWindowEx" (ByVal hWnd1 As Integer, ByVal hWnd2 As Integer, ByVal lpsz1 As String, ByVal lpsz2 As String) As Integer
+    Private Declare Auto Function FindWindowEx Lib "user32" Alias "FindWindowEx" (ByVal hWnd1 As Integer, ByVal hWnd2 As Integer, <MarshalAs(UnmanagedType.LPTStr)> ByVal lpsz1 As String, <MarshalAs(UnmanagedType.LPTStr)> ByVal lpsz2 As String) As Integer
     ''' <summary>
     ''' The result tells whether the window was visible before the call, not whether the call
     ''' worked, so a 0 is not an error.
