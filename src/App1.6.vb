@@ -42,33 +42,86 @@ Partial Public Class App1
     End Sub
 
     Private Sub sideabout_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sideabout.LinkClicked
-        Button5.Visible = False
-        Button4.Visible = False
-        Button3.Visible = False
-        Button1.Visible = False
-        ' All side links take sidesysinfo's family and size, and only sideabout becomes bold.
-        sidesysinfo.Font = New Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
-        sidecustomiza.Font = New Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
-        sideuser.Font = New Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
-        sideperformance.Font = New Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
-        sidesecurity.Font = New Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
-        sideadditional.Font = New Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
-        sideie.Font = New Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
-        sideabout.Font = New Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Bold)
-        ' Every page is removed, About included, so the Add below leaves About as the only page
-        ' whichever page was shown before. Removing a page that is not present does nothing.
-        TabControl1.TabPages.Remove(SysInfo)
-        TabControl1.TabPages.Remove(Logon)
-        TabControl1.TabPages.Remove(taskbar1)
-        TabControl1.TabPages.Remove(Security)
-        TabControl1.TabPages.Remove(Performance)
-        TabControl1.TabPages.Remove(WindowsExplorer)
-        TabControl1.TabPages.Remove(AdditionalTweaks)
-        TabControl1.TabPages.Remove(Windows8)
-        TabControl1.TabPages.Remove(About)
-        TabControl1.TabPages.Remove(additionmetro)
-        TabControl1.TabPages.Remove(ie)
-        TabControl1.TabPages.Add(About)
+        ShowPages(sideabout, About)
+    End Sub
+
+    Private Sub sidesysinfo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sidesysinfo.LinkClicked
+        ShowPages(sidesysinfo, SysInfo)
+    End Sub
+
+    Private Sub sidecustomiza_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sidecustomiza.LinkClicked
+        ShowPages(sidecustomiza, taskbar1, WindowsExplorer, Windows8)
+    End Sub
+
+    Private Sub sideuser_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sideuser.LinkClicked
+        ShowPages(sideuser, Logon)
+    End Sub
+
+    Private Sub sideperformance_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sideperformance.LinkClicked
+        ShowPages(sideperformance, Performance)
+    End Sub
+
+    Private Sub sidesecurity_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sidesecurity.LinkClicked
+        ShowPages(sidesecurity, Security)
+    End Sub
+
+    Private Sub sideie_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sideie.LinkClicked
+        ShowPages(sideie, ie)
+    End Sub
+
+    Private Sub sideadditional_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sideadditional.LinkClicked
+        ShowPages(sideadditional, AdditionalTweaks, additionmetro)
+    End Sub
+
+    ''' <summary>
+    ''' Shows the given pages alone. Only the clicked side link becomes bold; all side links take
+    ''' sidesysinfo's family and size. Every page is removed first, so the pages shown before go
+    ''' whichever they were; removing a page that is not present does nothing. Apply, Close,
+    ''' Restore Defaults and Create Restore Point show on the tweak pages only, not on System
+    ''' Information and About.
+    ''' </summary>
+    Private Sub ShowPages(ByVal link As LinkLabel, ByVal ParamArray pages() As TabPage)
+        For Each side As LinkLabel In {sidesysinfo, sidecustomiza, sideuser, sideperformance, sidesecurity, sideadditional, sideie, sideabout}
+            side.Font = New Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, If(side Is link, FontStyle.Bold, FontStyle.Regular))
+        Next
+        For Each page As TabPage In {SysInfo, Logon, taskbar1, Security, Performance, WindowsExplorer, AdditionalTweaks, Windows8, About, additionmetro, ie}
+            TabControl1.TabPages.Remove(page)
+        Next
+        TabControl1.TabPages.AddRange(pages)
+        Dim tweaks As Boolean = link IsNot sidesysinfo AndAlso link IsNot sideabout
+        Button5.Visible = tweaks
+        Button4.Visible = tweaks
+        Button3.Visible = tweaks
+        Button1.Visible = tweaks
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        CreateSystemRestorePoint()
+    End Sub
+
+    ''' <summary>
+    ''' Puts the taskbar thumbnail group back to the defaults Form1_Load uses for missing values:
+    ''' 200 px thumbnails, 16 px margins and a 400 ms hover delay. Apply writes them.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        minthumbnail.Value = 200
+        maxthumbnail.Value = 200
+        topmargin.Value = 16
+        bottommargin.Value = 16
+        leftmargin.Value = 16
+        rightmargin.Value = 16
+        delaytime.Value = 400
+        slide1.Text = minthumbnail.Value
+        slide11.Text = maxthumbnail.Value
+        slide2.Text = topmargin.Value
+        slide3.Text = bottommargin.Value
+        slide4.Text = leftmargin.Value
+        slide5.Text = rightmargin.Value
+        val.Text = delaytime.Value
     End Sub
 
     Private Sub LinkLabel1_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
@@ -109,6 +162,62 @@ Partial Public Class App1
     Private Sub notificationsdisplay_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles notificationsdisplay.Scroll
         ' The slider value is shown in seconds, e.g. value 5 gives "5 sec".
         Label46.Text = notificationsdisplay.Value & " sec"
+    End Sub
+
+    Private Sub firstbar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles firstbar.Scroll
+        first.Text = firstbar.Value
+    End Sub
+
+    Private Sub secondbar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles secondbar.Scroll
+        second.Text = secondbar.Value
+    End Sub
+
+    Private Sub thirdbar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles thirdbar.Scroll
+        third.Text = thirdbar.Value
+    End Sub
+
+    Private Sub delaytime_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles delaytime.Scroll
+        val.Text = delaytime.Value
+    End Sub
+
+    Private Sub minthumbnail_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles minthumbnail.Scroll
+        slide1.Text = minthumbnail.Value
+    End Sub
+
+    Private Sub maxthumbnail_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maxthumbnail.Scroll
+        slide11.Text = maxthumbnail.Value
+    End Sub
+
+    Private Sub topmargin_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles topmargin.Scroll
+        slide2.Text = topmargin.Value
+    End Sub
+
+    Private Sub bottommargin_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bottommargin.Scroll
+        slide3.Text = bottommargin.Value
+    End Sub
+
+    Private Sub leftmargin_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles leftmargin.Scroll
+        slide4.Text = leftmargin.Value
+    End Sub
+
+    Private Sub rightmargin_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rightmargin.Scroll
+        slide5.Text = rightmargin.Value
+    End Sub
+
+    Private Sub lefttoright_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lefttoright.Scroll
+        textlefttoright.Text = lefttoright.Value
+    End Sub
+
+    Private Sub righttoleft_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles righttoleft.Scroll
+        textrighttoleft.Text = righttoleft.Value
+    End Sub
+
+    Private Sub usernameslide_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles usernameslide.Scroll
+        textusernameslide.Text = usernameslide.Value
+    End Sub
+
+    Private Sub userpictureslide_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles userpictureslide.Scroll
+        textuserpicture.Text = userpictureslide.Value
     End Sub
 
     Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked

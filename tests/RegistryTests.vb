@@ -41,7 +41,7 @@ Public Class RegistryTests
         form.removecomplete.Checked = False
         form.ComboBox2.Text = "Never Group"
         form.halfmb.Checked = True
-        form.Button1.Visible = True
+        StartTests.ClickLink(form.sidecustomiza)
         form.Button1.PerformClick()
         Assert.Equal(1, Registry.CurrentUser.OpenSubKey("Software\Ultimate Windows Tweaker").GetValue("Applied"))
         Assert.Equal(4, Registry.LocalMachine.OpenSubKey(Services & "wuauserv").GetValue("Start"))

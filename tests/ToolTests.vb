@@ -6,7 +6,7 @@ Public Class ToolTests
     <Fact>
     Public Sub ShortcutArrowsAreRemovedAndRestored()
         Dim form = StartTests.ShowApp()
-        form.TabControl1.TabPages.Add(form.WindowsExplorer)
+        StartTests.ClickLink(form.sidecustomiza)
         form.TabControl1.SelectedTab = form.WindowsExplorer
         Dim shellIcons = "SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Icons"
         Assert.Equal("Remove Shortcut Arrows From Shortcut Icons", form.removeshortarrows.Text)
@@ -22,7 +22,7 @@ Public Class ToolTests
     Public Sub ClearRecentListItemsRemovesUsage()
         Registry.CurrentUser.CreateSubKey("Control Panel\Usage\Apps").SetValue("Count", 3)
         Dim form = StartTests.ShowApp()
-        form.TabControl1.TabPages.Add(form.additionmetro)
+        StartTests.ClickLink(form.sideadditional)
         form.TabControl1.SelectedTab = form.additionmetro
         form.clearrecentlistitems.PerformClick()
         Assert.Null(Registry.CurrentUser.OpenSubKey("Control Panel\Usage"))
