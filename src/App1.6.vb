@@ -84,7 +84,7 @@ Partial Public Class App1
         For Each side As LinkLabel In {sidesysinfo, sidecustomiza, sideuser, sideperformance, sidesecurity, sideadditional, sideie, sideabout}
             side.Font = New Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, If(side Is link, FontStyle.Bold, FontStyle.Regular))
         Next
-        For Each page As TabPage In {SysInfo, Logon, taskbar1, Security, Performance, WindowsExplorer, AdditionalTweaks, Windows8, About, additionmetro, ie}
+        For Each page As TabPage In AllPages()
             TabControl1.TabPages.Remove(page)
         Next
         TabControl1.TabPages.AddRange(pages)
@@ -94,6 +94,11 @@ Partial Public Class App1
         Button3.Visible = tweaks
         Button1.Visible = tweaks
     End Sub
+
+    ''' <summary>Every page of TabControl1, shown or not.</summary>
+    Private Function AllPages() As TabPage()
+        Return {SysInfo, Logon, taskbar1, Security, Performance, WindowsExplorer, AdditionalTweaks, Windows8, About, additionmetro, ie}
+    End Function
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Me.Close()
@@ -122,6 +127,64 @@ Partial Public Class App1
         slide4.Text = leftmargin.Value
         slide5.Text = rightmargin.Value
         val.Text = delaytime.Value
+    End Sub
+
+    ''' <summary>
+    ''' Puts every tweak control back to the state Form1_Load gives it when none of the values it
+    ''' reads exist. Every box is unchecked, then the boxes whose check passes on the default of
+    ''' its GetValue are checked again. The other controls take those defaults; the home page
+    ''' keeps its text, whose default is only "Error". Nothing is written: Apply does that.
+    ''' </summary>
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        For Each page As TabPage In AllPages()
+            UncheckBoxes(page)
+        Next
+        For Each box As CheckBox In {showstatusbar, autorestart, enablesmartscreen, dontreplacecmd, enableautoim, allowrunningexec, checkexecsign, usesoftwarerendering, enablesomooth, enabledonottrac, warnonclosingmultiple, enabledetectionof, notifywhendownloadcompletes, showcharms, switchbtwrecentapps, enablefirstsignin, useautoplayforall, hideinactiveicons, showballoons, CheckBox4, addopencommand}
+            box.Checked = True
+        Next
+        onemb.Checked = True
+        ' As in Form1_Load, the slideshow options are disabled while the slideshow box is unchecked.
+        sevenonbattery.Enabled = False
+        usethosepicswhich.Enabled = False
+        slideshowdura.Enabled = False
+        slideshowdura.Value = 0
+        notificationsdisplay.Value = 5
+        Label46.Text = notificationsdisplay.Value & " sec"
+        scrollbarwidth.Value = 255
+        changewindowpaddingsize.Text = 0
+        dpiscale.Text = 96
+        DomainUpDown2.Text = 10
+        blinkingcursorwidth.Value = 1
+        cursorblinkingtime.Value = 530
+        lefttoright.Value = 0
+        righttoleft.Value = 0
+        usernameslide.Value = 0
+        userpictureslide.Value = 0
+        textlefttoright.Text = lefttoright.Value
+        textrighttoleft.Text = righttoleft.Value
+        textusernameslide.Text = usernameslide.Value
+        textuserpicture.Text = userpictureslide.Value
+        firstbar.Value = 2000
+        secondbar.Value = 20000
+        thirdbar.Value = 5000
+        first.Text = firstbar.Value
+        second.Text = secondbar.Value
+        third.Text = thirdbar.Value
+        Button2_Click(sender, e)
+        ComboBox1.SelectedItem = "Automatically restart"
+        ComboBox2.Text = "Always Group"
+        ComboBox3.Text = "After Labels"
+        TextBox1.Text = ""
+        RichTextBox1.Text = ""
+    End Sub
+
+    Private Sub UncheckBoxes(ByVal parent As Control)
+        For Each child As Control In parent.Controls
+            If TypeOf child Is CheckBox Then
+                CType(child, CheckBox).Checked = False
+            End If
+            UncheckBoxes(child)
+        Next
     End Sub
 
     Private Sub LinkLabel1_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
