@@ -52,6 +52,21 @@ Public Class RegistryTests
         Assert.Null(Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\WindowsUpdate").GetValue("DisableWindowsUpdateAccess"))
         Assert.Equal(2, Registry.CurrentUser.OpenSubKey(Explorer & "\Advanced").GetValue("TaskbarGlomLevel"))
         Assert.Equal(512, Registry.LocalMachine.OpenSubKey(MemoryManagement).GetValue("SecondLevelDataCache"))
+        ' With autorestart checked the shell is restarted, then Timer1 shows the "You're done!" balloon.
+        Assert.True(form.Timer1.Enabled)
+        form.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ApplyWithoutShellRestartShowsTheBalloonAtOnce()
+        Dim form = StartTests.ShowApp()
+        StartTests.ClickLink(form.sideadditional)
+        form.autorestart.Checked = False
+        form.Button1.PerformClick()
+        Assert.Equal("0", Registry.CurrentUser.OpenSubKey("Software\Ultimate Windows Tweaker").GetValue("autorestart"))
+        Assert.False(form.Timer1.Enabled)
+        Assert.True(form.NotifyIcon1.Visible)
+        form.Dispose()
     End Sub
 
 End Class

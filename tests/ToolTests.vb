@@ -44,6 +44,30 @@ Public Class ToolTests
         form.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub UserAccountControlSettingsFailsQuietly()
+        Dim form = StartTests.ShowApp()
+        StartTests.ClickLink(form.sideuser)
+        form.Button6.PerformClick()
+        Assert.False(form.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub WebLinksOpenTheirPages()
+        ' No browser can be had here, so each click ends in Process.Start's failure to open the page.
+        Dim form = StartTests.ShowApp()
+        StartTests.ClickLink(form.sideabout)
+        For Each link In {form.LinkLabel1, form.LinkLabel2, form.LinkLabel3, form.LinkLabel5, form.LinkLabel6}
+            Dim failure = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() StartTests.ClickLink(link))
+            Assert.IsType(Of ComponentModel.Win32Exception)(failure.InnerException)
+        Next
+        Dim onClick = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each clickable As Control In {form.Label21, form.PictureBox3}
+            Dim failure = Assert.Throws(Of Reflection.TargetInvocationException)(Function() onClick.Invoke(clickable, {EventArgs.Empty}))
+            Assert.IsType(Of ComponentModel.Win32Exception)(failure.InnerException)
+        Next
+    End Sub
+
     Private Shared Function CheckForUpdates(served As String) As List(Of String)
         IO.File.WriteAllText(Environment.GetEnvironmentVariable("UPDATE_SITE_FILE"), served)
         Dim form = StartTests.ShowApp()
