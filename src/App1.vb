@@ -1,4 +1,3 @@
-Imports System.Runtime.InteropServices
 <Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class App1
     Inherits System.Windows.Forms.Form
