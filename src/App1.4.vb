@@ -91,7 +91,7 @@ Partial Public Class App1
         If My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Policies", True).CreateSubKey("Network").GetValue("NoEntireNetwork", 0) = 1 Then
             hideentire.Checked = True
         End If
-        If My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM", True).OpenSubKey("CurrentControlSet", True).OpenSubKey("Services", True).CreateSubKey("LanmanServer").CreateSubKey("Parameters").GetValue("AutoShareServer", 0) = 1 Then
+        If My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM", True).OpenSubKey("CurrentControlSet", True).OpenSubKey("Services", True).CreateSubKey("LanmanServer").CreateSubKey("Parameters").GetValue("AutoShareServer", 1) = 0 Then
             disabledefaultadminand.Checked = True
         End If
         If My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Internet Settings", True).GetValue("GlobalUserOffline", 0) = 1 Then
@@ -655,11 +655,10 @@ Partial Public Class App1
             systype.Text = "32-bit"
         End If
         ' 1048576 is 2^20, which turns bytes into MB. For example, 8589934592 bytes shows as 8192
-        ' MB. The GB figure divides by 1048576000, so the same memory shows as 8.192 rounded to 8
-        ' GB.
-        ram.Text = Math.Round((My.Computer.Info.TotalPhysicalMemory / 1048576), 0) & " MB/" & Math.Round((My.Computer.Info.TotalPhysicalMemory / 1048576000), 0) & " GB"
+        ' MB. The GB figure divides by 1073741824, which is 2^30, so the same memory shows as 8 GB.
+        ram.Text = Math.Round((My.Computer.Info.TotalPhysicalMemory / 1048576), 0) & " MB/" & Math.Round((My.Computer.Info.TotalPhysicalMemory / 1073741824), 0) & " GB"
         username.Text = Environment.UserName
-        Compname.Text = Environment.UserDomainName
+        Compname.Text = Environment.MachineName
         ' The default is the string "0", which converts to 0 in the numeric comparison, so a
         ' missing value leaves the box unchecked.
         If My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).CreateSubKey("Policies").CreateSubKey("System").GetValue("DisplayLastLogonInfo", "0") = 1 Then

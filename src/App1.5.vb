@@ -5,7 +5,9 @@ Partial Public Class App1
     ''' Applies every control on the form to the registry in one pass, in the fixed order below.
     ''' Each setting is written in both states. A checked box sets its value; an unchecked box
     ''' deletes it or writes the opposite value. The registry therefore follows the whole form, not
-    ''' only what changed. Where two blocks write the same value, the later one wins. Keys reached
+    ''' only what changed. The exceptions are the script host value, written only when checked,
+    ''' and the start background value, deleted only when it holds the 219 that a checked box
+    ''' writes. Where two blocks write the same value, the later one wins. Keys reached
     ''' only through OpenSubKey must already exist: OpenSubKey returns Nothing for a missing key,
     ''' and the next chained call then throws. Only CreateSubKey makes a missing key. Writes under
     ''' LocalMachine and ClassesRoot need write access to those hives and throw without it.
@@ -92,9 +94,11 @@ Partial Public Class App1
         Else
             My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM", True).OpenSubKey("CurrentControlSet", True).OpenSubKey("Control", True).OpenSubKey("Session Manager", True).OpenSubKey("Memory Management", True).DeleteValue("ClearPageFileAtShutdown", False)
         End If
-        ' Written on every apply, whatever the checkboxes say. SetValue converts the string "0" to
-        ' the DWORD 0.
-        My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows Script Host", True).OpenSubKey("Settings", True).SetValue("Enabled", "0", Microsoft.Win32.RegistryValueKind.DWord)
+        ' Written only when disablewinscripthost is checked; unchecked leaves the value as it is.
+        ' SetValue converts the string "0" to the DWORD 0.
+        If disablewinscripthost.Checked = True Then
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows Script Host", True).OpenSubKey("Settings", True).SetValue("Enabled", "0", Microsoft.Win32.RegistryValueKind.DWord)
+        End If
         If disablewinupdate.Checked = True Then
             ' In a service's Start value, 4 marks it disabled and 2 automatic start. Unchecked
             ' always writes 2, whatever the start type was before. Writing the value does not stop
@@ -150,8 +154,8 @@ Partial Public Class App1
             ' later write always wins. Only AutoShareServer keeps the value chosen here.
             ' CreateSubKey makes LanmanServer\Parameters if absent, and the later OpenSubKey-only
             ' writes to that key rely on it.
-            My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM", True).OpenSubKey("CurrentControlSet", True).OpenSubKey("Services", True).CreateSubKey("LanmanServer").CreateSubKey("Parameters").SetValue("AutoShareWks", 1, Microsoft.Win32.RegistryValueKind.DWord)
-            My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM", True).OpenSubKey("CurrentControlSet", True).OpenSubKey("Services", True).CreateSubKey("LanmanServer").CreateSubKey("Parameters").SetValue("AutoShareServer", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM", True).OpenSubKey("CurrentControlSet", True).OpenSubKey("Services", True).CreateSubKey("LanmanServer").CreateSubKey("Parameters").SetValue("AutoShareWks", 0, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM", True).OpenSubKey("CurrentControlSet", True).OpenSubKey("Services", True).CreateSubKey("LanmanServer").CreateSubKey("Parameters").SetValue("AutoShareServer", 0, Microsoft.Win32.RegistryValueKind.DWord)
         Else
             My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM", True).OpenSubKey("CurrentControlSet", True).OpenSubKey("Services", True).CreateSubKey("LanmanServer").CreateSubKey("Parameters").DeleteValue("AutoShareWks", False)
             My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM", True).OpenSubKey("CurrentControlSet", True).OpenSubKey("Services", True).CreateSubKey("LanmanServer").CreateSubKey("Parameters").DeleteValue("AutoShareServer", False)
@@ -294,7 +298,7 @@ Partial Public Class App1
         If showdesktopback.Checked = True Then
             ' SetValue converts the string "219" to the DWORD 219.
             My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Accent", True).SetValue("MotionAccentId_v1.00", "219", Microsoft.Win32.RegistryValueKind.DWord)
-        ElseIf My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Accent", True).GetValue("MotionAccentId_v1.00", 200) < 219 Then
+        ElseIf My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Accent", True).GetValue("MotionAccentId_v1.00", 200) = 219 Then
             My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Accent", True).DeleteValue("MotionAccentId_v1.00", False)
             If My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Accent", True).GetValue("MotionAccentId_v1.00", 200) > 219 Then
                 My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Accent", True).DeleteValue("MotionAccentId_v1.00", False)

@@ -11,9 +11,10 @@ Partial Public Class App1
         NotifyIcon1.ShowBalloonTip(5000, "Processing...", "We are just processing your request to create a system restore point.", ToolTipIcon.Info)
         If Not objWMIService Is Nothing Then
             ' The two numbers are passed as the restore point type and event type, in that order.
-            ' A return of 0 is taken as success.
+            ' A return of 0 is taken as success. When the call throws, objItem stays Nothing, which
+            ' would also equal 0, so it is reported as failed.
             Dim objItem = objWMIService.CreateRestorePoint("UWT Restore Point", 0, 100)
-            If objItem = 0 Then
+            If objItem IsNot Nothing AndAlso objItem = 0 Then
                 NotifyIcon1.ShowBalloonTip(6000, "Finished!", "Successfully created a restore point!", ToolTipIcon.Info)
             Else
                 MsgBox("Failed!", MsgBoxStyle.Critical)
@@ -299,6 +300,8 @@ Partial Public Class App1
             Dim x4 As String = My.Application.Info.Version.ToString
             If x3 = x4 Then
                 MsgBox("You're already on up-to-date version!", MsgBoxStyle.Information)
+            ElseIf x3 = "" Then
+                MsgBox("Failed!", MsgBoxStyle.Critical)
             Else
                 If MsgBox("Ultimate Windows Tweaker " & My.Computer.FileSystem.ReadAllText("C:\x2.txt") & " is available for download!" & Environment.NewLine & Environment.NewLine & "Do you want to update?", MsgBoxStyle.Information Or MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     System.Diagnostics.Process.Start("http://www.tweaks.example/ultimate-windows-tweaker-3-windows-8")

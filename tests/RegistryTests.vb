@@ -7,6 +7,7 @@ Public Class RegistryTests
     Private Shared ReadOnly MemoryManagement As String = "SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management"
     Private Shared ReadOnly Explorer As String = "Software\Microsoft\Windows\CurrentVersion\Explorer"
     Private Shared ReadOnly IEMain As String = "Software\Microsoft\Internet Explorer\Main"
+    Private Shared ReadOnly ScriptHost As String = "SOFTWARE\Microsoft\Windows Script Host\Settings"
 
     <Fact>
     Public Sub OpeningTheWindowShowsTheRegistry()
@@ -17,7 +18,9 @@ Public Class RegistryTests
         Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\System").SetValue("DisableCAD", 0, RegistryValueKind.DWord)
         Registry.CurrentUser.OpenSubKey(Explorer, True).SetValue("ShowDriveLettersFirst", 4, RegistryValueKind.DWord)
         Registry.CurrentUser.OpenSubKey("Control Panel\Desktop", True).SetValue("WaitToKillAppTimeout", "5000")
+        Registry.LocalMachine.OpenSubKey(Services & "LanmanServer\Parameters", True).SetValue("AutoShareServer", 0, RegistryValueKind.DWord)
         Dim form = StartTests.ShowApp()
+        Assert.True(form.disabledefaultadminand.Checked)
         Assert.True(form.delpagefile.Checked)
         Assert.True(form.disablewinupdate.Checked)
         Assert.True(form.turnoffsearchindexer.Checked)
@@ -33,7 +36,13 @@ Public Class RegistryTests
     <Fact>
     Public Sub ApplyWritesTheForm()
         Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\WindowsUpdate").SetValue("DisableWindowsUpdateAccess", 1)
+        Registry.LocalMachine.OpenSubKey(ScriptHost, True).SetValue("Enabled", 1, RegistryValueKind.DWord)
+        Registry.CurrentUser.OpenSubKey(Explorer & "\Accent", True).SetValue("MotionAccentId_v1.00", 219, RegistryValueKind.DWord)
         Dim form = StartTests.ShowApp()
+        Assert.True(form.showdesktopback.Checked)
+        form.showdesktopback.Checked = False
+        form.disablewinscripthost.Checked = False
+        form.disabledefaultadminand.Checked = True
         form.disablewinupdate.Checked = True
         form.showhttpserror.Checked = True
         form.checkexecsign.Checked = False
@@ -52,6 +61,9 @@ Public Class RegistryTests
         Assert.Null(Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\WindowsUpdate").GetValue("DisableWindowsUpdateAccess"))
         Assert.Equal(2, Registry.CurrentUser.OpenSubKey(Explorer & "\Advanced").GetValue("TaskbarGlomLevel"))
         Assert.Equal(512, Registry.LocalMachine.OpenSubKey(MemoryManagement).GetValue("SecondLevelDataCache"))
+        Assert.Equal(1, Registry.LocalMachine.OpenSubKey(ScriptHost).GetValue("Enabled"))
+        Assert.Null(Registry.CurrentUser.OpenSubKey(Explorer & "\Accent").GetValue("MotionAccentId_v1.00"))
+        Assert.Equal(0, Registry.LocalMachine.OpenSubKey(Services & "LanmanServer\Parameters").GetValue("AutoShareServer"))
         ' With autorestart checked the shell is restarted, then Timer1 shows the "You're done!" balloon.
         Assert.True(form.Timer1.Enabled)
         form.Dispose()

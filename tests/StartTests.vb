@@ -38,9 +38,9 @@ Public Class StartTests
         Assert.True(form.sidesysinfo.Font.Bold)
         Assert.Equal(If(Environment.Is64BitOperatingSystem, "64-bit", "32-bit"), form.systype.Text)
         Assert.Equal(Environment.UserName, form.username.Text)
-        Assert.Equal(Environment.UserDomainName, form.Compname.Text)
+        Assert.Equal(Environment.MachineName, form.Compname.Text)
         Dim bytes = My.Computer.Info.TotalPhysicalMemory
-        Assert.Equal(Math.Round(bytes / 1048576, 0) & " MB/" & Math.Round(bytes / 1048576000, 0) & " GB", form.ram.Text)
+        Assert.Equal(Math.Round(bytes / 1048576, 0) & " MB/" & Math.Round(bytes / 1073741824, 0) & " GB", form.ram.Text)
         Assert.Equal("Not Available", form.wei.Text)
         Assert.Equal("Ultimate Windows Tweaker 3", form.Text)
         Assert.Equal("3.0.0.0", GetType(App1).Assembly.GetName().Version.ToString())
