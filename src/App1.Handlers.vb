@@ -26,7 +26,7 @@ Partial Public Class App1
     ''' Shows the Windows Experience Index base score in wei. If GetObject fails, the label keeps
     ''' "Not Available".
     ''' </summary>
-    Private Sub WEI1()
+    Private Sub ShowExperienceIndex()
         On Error Resume Next
         Dim objWMIService As Object = GetObject("winmgmts:\\.\root\cimv2")
         If Not objWMIService Is Nothing Then
@@ -110,7 +110,7 @@ Partial Public Class App1
     End Sub
 
     ''' <summary>
-    ''' Puts the taskbar thumbnail group back to the defaults Form1_Load uses for missing values:
+    ''' Puts the taskbar thumbnail group back to the defaults App1_Load uses for missing values:
     ''' 200 px thumbnails, 16 px margins and a 400 ms hover delay. Apply writes them.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
@@ -131,7 +131,7 @@ Partial Public Class App1
     End Sub
 
     ''' <summary>
-    ''' Puts every tweak control back to the state Form1_Load gives it when none of the values it
+    ''' Puts every tweak control back to the state App1_Load gives it when none of the values it
     ''' reads exist. Every box is unchecked, then the boxes whose check passes on the default of
     ''' its GetValue are checked again. The other controls take those defaults; the home page
     ''' keeps its text, whose default is only "Error". Nothing is written: Apply does that.
@@ -144,7 +144,7 @@ Partial Public Class App1
             box.Checked = True
         Next
         onemb.Checked = True
-        ' As in Form1_Load, the slideshow options are disabled while the slideshow box is unchecked.
+        ' As in App1_Load, the slideshow options are disabled while the slideshow box is unchecked.
         sevenonbattery.Enabled = False
         usethosepicswhich.Enabled = False
         slideshowdura.Enabled = False
@@ -363,7 +363,7 @@ Partial Public Class App1
     End Sub
 
     Private Sub App1_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        WEI1()
+        ShowExperienceIndex()
     End Sub
 
 End Class

@@ -12,7 +12,7 @@ Partial Public Class App1
     ''' the window creates any missing keys under HKLM, HKCU and HKCR. Opening HKLM and HKCR keys as
     ''' writable needs administrator rights.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub App1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The refusal is decided by substring matches on the full OS name, so any name containing
         ' "XP", "Vista" or "7" stops the program. Or does not short-circuit, so all three tests
         ' always run. End stops the process at once, before any other part of Load runs.
