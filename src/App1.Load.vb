@@ -158,7 +158,7 @@ Partial Public Class App1
         ' On .NET 4.0 without an application manifest that declares newer Windows support, Windows
         ' 8.1 and later report version 6.2 here.
         Label41.Text = "Version " & Environment.OSVersion.Version.Major & "." & Environment.OSVersion.Version.Minor & " and Build " & Environment.OSVersion.Version.Build
-        Label34.Text = Environment.OSVersion.ServicePack.ToString
+        Label34.Text = Environment.OSVersion.ServicePack
         ' This shows the same MessageDuration value read above, with a seconds suffix.
         Label46.Text = My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", True).CreateSubKey("Accessibility").GetValue("MessageDuration", "5") & " sec"
 
@@ -169,13 +169,11 @@ Partial Public Class App1
         If My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).CreateSubKey("Ultimate Windows Tweaker").GetValue("autorestart", "1") = 1 Then
             autorestart.Checked = True
         End If
-        Dim Tempkey As RegistryKey
-        ' Tempkey only creates Policies\ActiveDesktop. That key must exist before the
+        ' This only creates Policies\ActiveDesktop. That key must exist before the
         ' NoChangingWallpaper read further down, which uses OpenSubKey and would otherwise get
         ' Nothing.
-        Tempkey = My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).CreateSubKey("Policies").CreateSubKey("ActiveDesktop")
-        Dim Oyekey As RegistryKey
-        Oyekey = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Policies", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).CreateSubKey("Personalization")
+        My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).CreateSubKey("Policies").CreateSubKey("ActiveDesktop")
+        My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Policies", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).CreateSubKey("Personalization")
         ' Every page is removed here and only SysInfo is added back later. The window therefore
         ' always opens on the system information page, whatever order the designer used.
         TabControl1.TabPages.Remove(SysInfo)
@@ -305,12 +303,12 @@ Partial Public Class App1
         ' The stored value is in units of -15 per pixel. For example, -60 / -15 = 4 pixels. A
         ' missing value gives 0.
         changewindowpaddingsize.Text = My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel\Desktop\WindowMetrics", True).GetValue("PaddedBorderWidth", 0) / -15
-        lefttoright.Value = CInt(My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion", True).CreateSubKey("ImmersiveShell").CreateSubKey("Grid").GetValue("Launcher_SessionLogin_IndividualTower_Offset", 0))
+        lefttoright.Value = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion", True).CreateSubKey("ImmersiveShell").CreateSubKey("Grid").GetValue("Launcher_SessionLogin_IndividualTower_Offset", 0)
         ' This and the next two lines reach the same Grid key as the line above, through a
         ' combined subkey path.
-        righttoleft.Value = CInt(My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\", True).CreateSubKey("ImmersiveShell\Grid").GetValue("Launcher_SessionLogin_Tower_Offset", 0))
-        usernameslide.Value = CInt(My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion", True).CreateSubKey("ImmersiveShell\Grid").GetValue("Launcher_SessionLogin_IconText_Offset", 0))
-        userpictureslide.Value = CInt(My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion", True).CreateSubKey("ImmersiveShell\Grid").GetValue("Launcher_SessionLogin_Icon_Offset", 0))
+        righttoleft.Value = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\", True).CreateSubKey("ImmersiveShell\Grid").GetValue("Launcher_SessionLogin_Tower_Offset", 0)
+        usernameslide.Value = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion", True).CreateSubKey("ImmersiveShell\Grid").GetValue("Launcher_SessionLogin_IconText_Offset", 0)
+        userpictureslide.Value = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion", True).CreateSubKey("ImmersiveShell\Grid").GetValue("Launcher_SessionLogin_Icon_Offset", 0)
 
         If My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", True).GetValue("SeparateProcess", 0) = 1 Then
             launchfoldersina.Checked = True
