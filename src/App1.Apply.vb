@@ -60,33 +60,27 @@ Partial Public Class App1
         ' with indexes 0 to 3. The string must hold an even number of hex digits; an odd last
         ' digit is never read.
         Dim Bytes(ByteCode.Length \ 2 - 1) As Byte
-        Dim Val As String
         ' For eight characters the loop runs i = 0, 2, 4, 6. Stopping at Length - 3 still reaches
         ' the last pair, since Substring(6, 2) reads characters 6 and 7. Each pair lands at index
         ' i \ 2.
         For i As Integer = 0 To ByteCode.Length - 3 Step 2
-            Val = ByteCode.Substring(i, 2)
             ' AllowHexSpecifier parses the pair as hexadecimal digits with no prefix; a non-hex
             ' character throws.
-            Dim B As Byte = Byte.Parse(Val, System.Globalization.NumberStyles.AllowHexSpecifier)
-            Bytes(i \ 2) = B
+            Bytes(i \ 2) = Byte.Parse(ByteCode.Substring(i, 2), System.Globalization.NumberStyles.AllowHexSpecifier)
         Next
         ' Same conversion as above for the second string. Both arrays are built on every apply,
         ' whichever one the checkbox selects.
-        Dim revert100 = "19000000"
-        Dim revert101(revert100.Length \ 2 - 1) As Byte
-        Dim Val1 As String
-        For i As Integer = 0 To revert100.Length - 3 Step 2
-            Val1 = revert100.Substring(i, 2)
-            Dim B1 As Byte = Byte.Parse(Val1, System.Globalization.NumberStyles.AllowHexSpecifier)
-            revert101(i \ 2) = B1
+        Dim RevertCode = "19000000"
+        Dim RevertBytes(RevertCode.Length \ 2 - 1) As Byte
+        For i As Integer = 0 To RevertCode.Length - 3 Step 2
+            RevertBytes(i \ 2) = Byte.Parse(RevertCode.Substring(i, 2), System.Globalization.NumberStyles.AllowHexSpecifier)
         Next
         ' The chosen array is written as REG_BINARY over the existing Link value. Neither branch
         ' deletes it, so the value always ends up present.
         If removeshortc.Checked = True Then
             My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).SetValue("Link", Bytes, Microsoft.Win32.RegistryValueKind.Binary)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).SetValue("Link", revert101, Microsoft.Win32.RegistryValueKind.Binary)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).SetValue("Link", RevertBytes, Microsoft.Win32.RegistryValueKind.Binary)
         End If
         'Clear page file on shutdown
         If delpagefile.Checked = True Then
@@ -479,7 +473,6 @@ Partial Public Class App1
         Else
             My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", True).SetValue("FullRowSelect", 1, Microsoft.Win32.RegistryValueKind.DWord)
         End If
-        Dim DarkTheme = "CLSID\{031E4825-7B94-4dc3-B131-E946B44C8DD5}"
         ' SetValue converts the text to a DWORD, so "96" stores 96. Empty or non-numeric text
         ' throws, and LogPixels keeps its previous value.
         My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel\Desktop", True).SetValue("LogPixels", dpiscale.Text, Microsoft.Win32.RegistryValueKind.DWord)
