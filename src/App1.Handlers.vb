@@ -296,11 +296,10 @@ Partial Public Class App1
             My.Computer.FileSystem.DeleteFile("C:\x2.txt")
             NotifyIcon1.ShowBalloonTip(6000, "Downloading...", "We are downloading a small file to check for updates.", ToolTipIcon.Info)
             My.Computer.Network.DownloadFile("http://www.tweaks.example/downloads/x1.txt", "C:\x2.txt")
-            Dim x3 As String = My.Computer.FileSystem.ReadAllText("C:\x2.txt")
-            Dim x4 As String = My.Application.Info.Version.ToString
-            If x3 = x4 Then
+            Dim latestVersion As String = My.Computer.FileSystem.ReadAllText("C:\x2.txt")
+            If latestVersion = My.Application.Info.Version.ToString Then
                 MsgBox("You're already on up-to-date version!", MsgBoxStyle.Information)
-            ElseIf x3 = "" Then
+            ElseIf latestVersion = "" Then
                 MsgBox("Failed!", MsgBoxStyle.Critical)
             Else
                 If MsgBox("Ultimate Windows Tweaker " & My.Computer.FileSystem.ReadAllText("C:\x2.txt") & " is available for download!" & Environment.NewLine & Environment.NewLine & "Do you want to update?", MsgBoxStyle.Information Or MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
