@@ -302,11 +302,11 @@ Partial Public Class App1
             ElseIf latestVersion = "" Then
                 MsgBox("Failed!", MsgBoxStyle.Critical)
             Else
-                If MsgBox("Ultimate Windows Tweaker " & My.Computer.FileSystem.ReadAllText("C:\x2.txt") & " is available for download!" & Environment.NewLine & Environment.NewLine & "Do you want to update?", MsgBoxStyle.Information Or MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                If MsgBox("Ultimate Windows Tweaker " & latestVersion & " is available for download!" & Environment.NewLine & Environment.NewLine & "Do you want to update?", MsgBoxStyle.Information Or MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     System.Diagnostics.Process.Start("http://www.tweaks.example/ultimate-windows-tweaker-3-windows-8")
                 End If
             End If
-            ' The downloaded file is removed after both reads of it.
+            ' The downloaded file is removed once it has been read.
             My.Computer.FileSystem.DeleteFile("C:\x2.txt")
         Else
             MsgBox("Internet connection is unavailable!", MsgBoxStyle.Critical)
